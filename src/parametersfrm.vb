@@ -15,7 +15,7 @@ Public Class parametersfrm
     Private Sub addcheckedcmd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles addcheckedcmd.Click
         corematerial()
     End Sub
-    Private Sub corematerial()
+    Friend Sub corematerial()
         ' The editor box is cleared before the material check, so the early exit below leaves it
         ' empty rather than showing the old text.
         mainfrm.mateditbox.Text = ""
@@ -57,6 +57,7 @@ Public Class parametersfrm
         Dim unsmoothedTangents, description, guisurf, sort, spectrum, deform, blend, solid, water As String
         Dim playerclip, MonsterClip, moveableclip, ikclip, blood, trigger, aassolid, aasobstacle, flashlight_trigger As String
         Dim nonsolid, nullNormal, areaportal, qer_nocarve, discrete, noFragment, slick, collision, noimpact, nodamage, ladder, nosteps, snd_emited, opt04table As String
+        Dim scale, centerScale, shear, rotate As String
         ' Each ticked box produces its keyword followed by a line break. An unticked box
         ' contributes an empty string, so it adds nothing to addpara.
         If noshadowschk.Checked = True Then
@@ -300,11 +301,31 @@ Public Class parametersfrm
         snd_emited = mat_soundfxlist.Text & Environment.NewLine
 
         If adv_parameters.Scrollchk.Checked = True Then
-            opt04table = "Scrolltime * " & adv_parameters.scroll_txt01.Text & " , time * " & adv_parameters.scroll_txt02.Text
+            opt04table = "Scroll time * " & adv_parameters.scroll_txt01.Text & " , time * " & adv_parameters.scroll_txt02.Text & Environment.NewLine
+        End If
+        If adv_parameters.scalechk.Checked = True Then
+            scale = "scale " & adv_parameters.scaletxt.Text & Environment.NewLine
+        Else
+            scale = ""
+        End If
+        If adv_parameters.centerscalechk.Checked = True Then
+            centerScale = "centerScale " & adv_parameters.centerscaletxt.Text & Environment.NewLine
+        Else
+            centerScale = ""
+        End If
+        If adv_parameters.shearchk.Checked = True Then
+            shear = "shear " & adv_parameters.sheartxt.Text & Environment.NewLine
+        Else
+            shear = ""
+        End If
+        If adv_parameters.Rotatechk.Checked = True Then
+            rotate = "rotate " & adv_parameters.Rotatetxt.Text & Environment.NewLine
+        Else
+            rotate = ""
         End If
         ' This concatenation, not the order of the blocks above, decides the output order; for
         ' example nooverlays is written before forceoverlays. addpara always ends with the sound
         ' line's line break, which puts a blank line before the editor image.
-        addpara = noshadows & noselfshadow & forceshadows & nooverlays & forceoverlays & translucent & clamp & zeroclamp & alphazeroclamp & forceOpaque & twoSided & backSided & mirror & noFog & unsmoothedTangents & description & guisurf & sort & spectrum & deform & solid & water & playerclip & MonsterClip & moveableclip & ikclip & blood & trigger & aassolid & aasobstacle & flashlight_trigger & nonsolid & nullNormal & areaportal & qer_nocarve & discrete & noFragment & slick & collision & noimpact & nodamage & ladder & nosteps & snd_emited
+        addpara = noshadows & noselfshadow & forceshadows & nooverlays & forceoverlays & translucent & clamp & zeroclamp & alphazeroclamp & forceOpaque & twoSided & backSided & mirror & noFog & unsmoothedTangents & description & guisurf & sort & spectrum & deform & solid & water & playerclip & MonsterClip & moveableclip & ikclip & blood & trigger & aassolid & aasobstacle & flashlight_trigger & nonsolid & nullNormal & areaportal & qer_nocarve & discrete & noFragment & slick & collision & noimpact & nodamage & ladder & nosteps & opt04table & scale & centerScale & shear & rotate & snd_emited
     End Sub
 End Class

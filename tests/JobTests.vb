@@ -46,6 +46,19 @@ Public Class JobTests
     End Sub
 
     <Fact>
+    Public Sub AddPutsTheTickedAdvancedParametersBeforeTheSoundLine()
+        forms.mainfrm.creatematerialmnu.PerformClick()
+        forms.mainfrm.addparametersmnu.PerformClick()
+        forms.parametersfrm.mat_soundfxlist.Text = "stone"
+        forms.mainfrm.advparametersmnu.PerformClick()
+        forms.adv_parameters.Scrollchk.Checked = True
+        forms.adv_parameters.Rotatechk.Checked = True
+        forms.adv_parameters.Addcmd.PerformClick()
+        Assert.Equal({"{", "Scroll time *  0.5 , time *  0.5", "rotate 0.5", "stone"}, forms.mainfrm.mateditbox.Lines.Skip(1).Take(4))
+        Assert.False(forms.adv_parameters.Visible)
+    End Sub
+
+    <Fact>
     Public Sub FontColourChosenInSettingsReachesTheEditor()
         forms.mainfrm.settingsmnu.PerformClick()
         forms.Settings.ColorDialog1.Color = Color.Red

@@ -1,5 +1,6 @@
 ''' <summary>
-''' The rules and error paths that the jobs rest on: the material path and the map browser.
+''' The rules and error paths that the jobs rest on: the material path, the advanced parameters
+''' and the map browser.
 ''' </summary>
 Public Class RuleTests
     Implements IDisposable
@@ -31,6 +32,16 @@ Public Class RuleTests
         forms.mainfrm.addparametersmnu.PerformClick()
         Assert.Equal({"Oops!"}, Answering(Sub() forms.parametersfrm.addcheckedcmd.PerformClick(), Press("OK")))
         Assert.Equal("", forms.mainfrm.mateditbox.Text)
+    End Sub
+
+    <Fact>
+    Public Sub UntickedAdvancedParametersAddNoLine()
+        forms.mainfrm.advparametersmnu.PerformClick()
+        forms.adv_parameters.scalechk.Checked = True
+        forms.adv_parameters.centerscalechk.Checked = True
+        forms.adv_parameters.shearchk.Checked = True
+        forms.adv_parameters.Addcmd.PerformClick()
+        Assert.Equal({"{", "scale 2, 2", "centerScale 2, 2", "shear 2, 2", "", "", "qer_editorimage textures/custom/sample_ed.tga"}, forms.mainfrm.mateditbox.Lines.Skip(1).Take(7))
     End Sub
 
     <Theory>
