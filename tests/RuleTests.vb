@@ -62,9 +62,9 @@ Public Class RuleTests
     End Sub
 
     Private Function MakeTga(ByVal name As String) As String
-        Dim folder = IO.Path.Combine(basepath, "textures", "custom")
-        IO.Directory.CreateDirectory(folder)
-        IO.File.WriteAllText(IO.Path.Combine(folder, name), "")
-        Return IO.Path.Combine(folder, name)
+        Dim tga = IO.Path.Combine(basepath, "textures", "custom", name)
+        IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(tga))
+        IO.File.WriteAllText(tga, "")
+        Return tga
     End Function
 End Class
