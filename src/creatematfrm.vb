@@ -62,7 +62,7 @@ Public Class creatematfrm
     End Sub
 
     Private Sub searchcmd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles searchcmd.Click
-        open_tga_dlg.ShowDialog() 'open up the search window
+        If open_tga_dlg.ShowDialog() <> DialogResult.OK Then Exit Sub 'open up the search window, a cancel keeps the typed path
         matpathtxt.Text = open_tga_dlg.FileName 'send file path to text box
         ' These checks are case sensitive and run before the stripping below. Every change to the
         ' text also fires matpathtxt_TextChanged, which refreshes the labels.

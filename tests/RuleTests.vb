@@ -54,6 +54,13 @@ Public Class RuleTests
     End Sub
 
     <Fact>
+    Public Sub CancellingTheBrowserKeepsTheTypedPath()
+        forms.creatematfrm.matpathtxt.Text = "textures/custom/typed"
+        Assert.Equal({"Open"}, Answering(Sub() forms.creatematfrm.searchcmd.PerformClick(), Press("Cancel")))
+        Assert.Equal("textures/custom/typed", forms.creatematfrm.matpathtxt.Text)
+    End Sub
+
+    <Fact>
     Public Sub BrowsingStripsTheBasePathAndTheDiffuseSuffix()
         forms.mainfrm.settingsmnu.PerformClick()
         forms.Settings.d3basepathtxt.Text = basepath & "/"
