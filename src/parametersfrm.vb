@@ -56,7 +56,7 @@ Public Class parametersfrm
         Dim zeroclamp, alphazeroclamp, forceOpaque, twoSided, backSided, mirror, noFog As String
         Dim unsmoothedTangents, description, guisurf, sort, spectrum, deform, blend, solid, water As String
         Dim playerclip, MonsterClip, moveableclip, ikclip, blood, trigger, aassolid, aasobstacle, flashlight_trigger As String
-        Dim nonsolid, nullNormal, areaportal, qer_nocarve, discrete, noFragment, slick, collision, noimpact, nodamage, ladder, nosteps, snd_emited, opt04table As String
+        Dim nonsolid, nullNormal, areaportal, qer_nocarve, discrete, noFragment, slick, collision, noimpact, nodamage, ladder, nosteps, snd_emited, scroll As String
         Dim scale, centerScale, shear, rotate As String
         ' Each ticked box produces its keyword followed by a line break. An unticked box
         ' contributes an empty string, so it adds nothing to addpara.
@@ -301,7 +301,7 @@ Public Class parametersfrm
         snd_emited = mat_soundfxlist.Text & Environment.NewLine
 
         If adv_parameters.Scrollchk.Checked = True Then
-            opt04table = "Scroll time * " & adv_parameters.scroll_txt01.Text & " , time * " & adv_parameters.scroll_txt02.Text & Environment.NewLine
+            scroll = "Scroll time * " & adv_parameters.scroll_txt01.Text & " , time * " & adv_parameters.scroll_txt02.Text & Environment.NewLine
         End If
         If adv_parameters.scalechk.Checked = True Then
             scale = "scale " & adv_parameters.scaletxt.Text & Environment.NewLine
@@ -326,6 +326,6 @@ Public Class parametersfrm
         ' This concatenation, not the order of the blocks above, decides the output order; for
         ' example nooverlays is written before forceoverlays. addpara always ends with the sound
         ' line's line break, which puts a blank line before the editor image.
-        addpara = noshadows & noselfshadow & forceshadows & nooverlays & forceoverlays & translucent & clamp & zeroclamp & alphazeroclamp & forceOpaque & twoSided & backSided & mirror & noFog & unsmoothedTangents & description & guisurf & sort & spectrum & deform & solid & water & playerclip & MonsterClip & moveableclip & ikclip & blood & trigger & aassolid & aasobstacle & flashlight_trigger & nonsolid & nullNormal & areaportal & qer_nocarve & discrete & noFragment & slick & collision & noimpact & nodamage & ladder & nosteps & opt04table & scale & centerScale & shear & rotate & snd_emited
+        addpara = noshadows & noselfshadow & forceshadows & nooverlays & forceoverlays & translucent & clamp & zeroclamp & alphazeroclamp & forceOpaque & twoSided & backSided & mirror & noFog & unsmoothedTangents & description & guisurf & sort & spectrum & deform & solid & water & playerclip & MonsterClip & moveableclip & ikclip & blood & trigger & aassolid & aasobstacle & flashlight_trigger & nonsolid & nullNormal & areaportal & qer_nocarve & discrete & noFragment & slick & collision & noimpact & nodamage & ladder & nosteps & scroll & scale & centerScale & shear & rotate & snd_emited
     End Sub
 End Class
