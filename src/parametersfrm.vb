@@ -28,8 +28,8 @@ Public Class parametersfrm
         End If
         ' For example, a path of textures/base/wall gives "diffusemap textures/base/wall_d.tga"
         ' and "qer_editorimage textures/base/wall_ed.tga".
-        diffusemap = "diffusemap " & creatematfrm.matpathtxt.Text & "_d" & ".tga"
-        editorimage = "qer_editorimage " & creatematfrm.matpathtxt.Text & "_ed" & ".tga"
+        diffusemap = "diffusemap " & creatematfrm.matpathtxt.Text & "_d.tga"
+        editorimage = "qer_editorimage " & creatematfrm.matpathtxt.Text & "_ed.tga"
         ' The bump map uses the "_local.tga" suffix. When unticked it is an empty string, not an
         ' omitted line.
         If creatematfrm.bumpmapchk.Checked = True Then
@@ -54,7 +54,7 @@ Public Class parametersfrm
     Private Sub add_parameters()
         Dim noshadows, noselfshadow, forceshadows, forceoverlays, nooverlays, translucent, clamp As String
         Dim zeroclamp, alphazeroclamp, forceOpaque, twoSided, backSided, mirror, noFog As String
-        Dim unsmoothedTangents, description, guisurf, sort, spectrum, deform, blend, solid, water As String
+        Dim unsmoothedTangents, description, guisurf, sort, spectrum, deform, solid, water As String
         Dim playerclip, MonsterClip, moveableclip, ikclip, blood, trigger, aassolid, aasobstacle, flashlight_trigger As String
         Dim nonsolid, nullNormal, areaportal, qer_nocarve, discrete, noFragment, slick, collision, noimpact, nodamage, ladder, nosteps, snd_emited, scroll As String
         Dim scale, centerScale, shear, rotate As String
@@ -84,11 +84,6 @@ Public Class parametersfrm
             nooverlays = "nooverlays" & Environment.NewLine
         Else
             nooverlays = ""
-        End If
-        If forceoverlayschk.Checked = True Then
-            forceoverlays = "forceoverlays" & Environment.NewLine
-        Else
-            forceoverlays = ""
         End If
         If Translucentchk.Checked = True Then
             translucent = "translucent" & Environment.NewLine
@@ -251,11 +246,6 @@ Public Class parametersfrm
         Else
             discrete = ""
         End If
-        If discretechk.Checked = True Then
-            discrete = "discrete" & Environment.NewLine
-        Else
-            discrete = ""
-        End If
         If noFragmentchk.Checked = True Then
             noFragment = "noFragment" & Environment.NewLine
         Else
@@ -270,11 +260,6 @@ Public Class parametersfrm
             collision = "collision" & Environment.NewLine
         Else
             collision = ""
-        End If
-        If slickchk.Checked = True Then
-            slick = "slick" & Environment.NewLine
-        Else
-            slick = ""
         End If
         If noimpactchk.Checked = True Then
             noimpact = "noimpact" & Environment.NewLine
